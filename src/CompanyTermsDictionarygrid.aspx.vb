@@ -2,12 +2,10 @@ Public Class CompanyTermsDictionarygrid
     Inherits AspNetMaker9_Travel_System_Centralized
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs)
-        Dim pageObject As AspNetMaker9_Travel_System_Centralized = Me
-        CompanyTermsDictionary_grid = New cCompanyTermsDictionary_grid(pageObject)
+        CompanyTermsDictionary_grid = New cCompanyTermsDictionary_grid(Me)
         ' Save the active page before the grid replaces it, so Page_Unload can restore it
         ' afterwards.
-        Dim CurrentMasterPage = CurrentPage
-        MasterPage = CurrentMasterPage
+        MasterPage = CurrentPage
         CurrentPage = CompanyTermsDictionary_grid
         CompanyTermsDictionary_grid.Page_Init()
 
